@@ -91,6 +91,11 @@ Public Class DataTableTableAdapterTests
         Assert.Equal("added,changed again,kept", Subjects())
         Assert.Equal(String.Join(",", table.Select("", "subject").Select(Function(row) row("subject"))), Subjects())
         Assert.Equal(#2026-12-18 08:00#, Sql("SELECT startdatetime FROM calendarevents WHERE subject = 'added'"))
+        ' The saved row carries the eventid that the database gave it, so it can be changed and saved again.
+        Assert.Equal(Sql("SELECT eventid FROM calendarevents WHERE subject = 'added'"), added("eventid"))
+        added("subject") = "added, then changed"
+        Assert.Equal(1, adapter.Update(events))
+        Assert.Equal("added, then changed,changed again,kept", Subjects())
     End Sub
 
     <Fact>
