@@ -11,7 +11,12 @@ if [ ! -s "$data/PG_VERSION" ]; then
   if [ "$(id -u)" = 0 ]; then chown postgres "$data"; fi
   as_pg "$bin/initdb" -D "$data" -U postgres --auth=trust >/dev/null
 fi
-if ! as_pg "$bin/pg_ctl" -D "$data" status >/dev/null; then
+if ! "$bin/pg_isready" -q -h 127.0.0.1 -p 5432; then
+  # A server killed with its machine leaves lock files whose pid may now be another process's.
+  for lock in "$data/postmaster.pid" /tmp/.s.PGSQL.5432.lock; do
+    pid=$(head -n 1 "$lock" 2>/dev/null) || continue
+    tr '\0' ' ' 2>/dev/null <"/proc/$pid/cmdline" | grep -qF -- "$data" || rm -f "$lock"
+  done
   as_pg "$bin/pg_ctl" -D "$data" -l "$data/server.log" -w \
     -o "-c listen_addresses=127.0.0.1 -p 5432 -k /tmp" start
 fi
